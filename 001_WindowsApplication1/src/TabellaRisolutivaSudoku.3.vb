@@ -1,0 +1,13 @@
+Option Strict On
+Option Explicit On
+
+Imports sudoku16Element
+
+Partial Public Class TabellaRisolutivaSudoku
+    Inherits System.Windows.Forms.Form
+
+#Region " Dichiarazione Elementi Sudoku "
+
+#End Region
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class TabellaRisolutivaSudoku
+  Inherits System.Windows.Forms.Form
+
+End Class
