@@ -45,21 +45,23 @@ Friend Module FormHarness
         Next
     End Function
 
-    ''' <summary>Grid row and column of a cell, 0 to 15, from the order of the cells' positions.</summary>
-    Function RowCol(ByVal f As Form, ByVal cell As Control) As Point
+    ''' <summary>Each cell's grid column (X) and row (Y), 0 to 15, from the order of the cells' positions.</summary>
+    Function Places(ByVal f As Form) As Dictionary(Of sudokuElement4x4, Point)
         Dim xs As New SortedSet(Of Integer), ys As New SortedSet(Of Integer)
         For Each c As sudokuElement4x4 In Cells(f)
             xs.Add(c.Location.X)
             ys.Add(c.Location.Y)
         Next
-        Return New Point(xs.ToList().IndexOf(cell.Location.X), ys.ToList().IndexOf(cell.Location.Y))
+        Dim cols As List(Of Integer) = xs.ToList(), rows As List(Of Integer) = ys.ToList()
+        Dim found As New Dictionary(Of sudokuElement4x4, Point)
+        For Each c As sudokuElement4x4 In Cells(f)
+            found(c) = New Point(cols.IndexOf(c.Location.X), rows.IndexOf(c.Location.Y))
+        Next
+        Return found
     End Function
 
     Function CellAt(ByVal f As Form, ByVal row As Integer, ByVal col As Integer) As sudokuElement4x4
-        For Each c As sudokuElement4x4 In Cells(f)
-            If RowCol(f, c) = New Point(col, row) Then Return c
-        Next
-        Return Nothing
+        Return Places(f).First(Function(p) p.Value = New Point(col, row)).Key
     End Function
 
     Function SharesUnit(ByVal a As Point, ByVal b As Point) As Boolean

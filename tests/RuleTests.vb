@@ -6,10 +6,7 @@ Public Class RuleTests
     <Fact>
     Public Sub EveryCellReachesExactlyItsRowColumnAndBox()
         WithForm(Sub(f)
-                     Dim places As New Dictionary(Of sudokuElement4x4, Point)
-                     For Each c As sudokuElement4x4 In Cells(f)
-                         places(c) = RowCol(f, c)
-                     Next
+                     Dim places As Dictionary(Of sudokuElement4x4, Point) = FormHarness.Places(f)
                      Dim n As Integer = 0
                      For Each sender As sudokuElement4x4 In places.Keys
                          n = n Mod 16 + 1
