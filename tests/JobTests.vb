@@ -70,6 +70,14 @@ Public Class JobTests
                      Assert.Equal(Color.Black, Candidate(CellAt(f, 7, 4), 7).BackColor)
                      Assert.Equal(Color.White, Candidate(CellAt(f, 8, 7), 7).BackColor)
                      Assert.Equal(Color.White, Candidate(CellAt(f, 0, 6), 8).BackColor)
+                     RightClick(Candidate(cell, 7))
+                     ' A window too small for the grid scrolls, and the digit still reaches its own box.
+                     f.ClientSize = New Size(866, 600)
+                     f.AutoScrollPosition = New Point(0, 300)
+                     Application.DoEvents()
+                     RightClick(Candidate(CellAt(f, 4, 0), 1))
+                     Assert.Equal(Color.Black, Candidate(CellAt(f, 7, 3), 1).BackColor)
+                     Assert.Equal(Color.White, Candidate(CellAt(f, 3, 3), 1).BackColor)
                  End Sub)
     End Sub
 

@@ -85,9 +85,13 @@ Partial Public Class TabellaRisolutivaSudoku
         ' The sender is always a cell, because only the cell controls' Magic events are wired to
         ' this handler.
         Dim e1 As sudokuElement4x4 = CType(sender, sudokuElement4x4)
+        ' Scrolling the form moves every cell by AutoScrollPosition, so the places below are the
+        ' unscrolled ones that the bands are measured in.
+        Dim pos1 As Point = e1.Location - New Size(AutoScrollPosition)
         For Each cont As Control In Me.Controls
             If TypeOf cont Is sudokuElement4x4 Then
                 Dim e2 As sudokuElement4x4 = CType(cont, sudokuElement4x4)
+                Dim pos2 As Point = e2.Location - New Size(AutoScrollPosition)
                 Dim flag As Boolean = False
                 ' Cells are compared by name, so the sender never updates itself.
                 If Not e2.Name = e1.Name Then
@@ -98,50 +102,50 @@ Partial Public Class TabellaRisolutivaSudoku
                     ' row or column. Two cells share a box only when both their X and their Y fall
                     ' in the same band. For example, X=300,Y=500 and X=400,Y=450 both fall in the
                     ' X band 224–439 and the Y band 440–655, so they share a box.
-                    If e2.Location.Y < 224 Then
-                        If e1.Location.Y < 224 Then
-                            If e2.Location.X < 224 Then
-                                If e1.Location.X < 224 Then flag = True
-                            ElseIf e2.Location.X < 440 Then
-                                If e1.Location.X >= 224 And e1.Location.X < 440 Then flag = True
-                            ElseIf e2.Location.X < 656 Then
-                                If e1.Location.X >= 440 And e1.Location.X < 656 Then flag = True
-                            ElseIf e1.Location.X >= 656 Then
+                    If pos2.Y < 224 Then
+                        If pos1.Y < 224 Then
+                            If pos2.X < 224 Then
+                                If pos1.X < 224 Then flag = True
+                            ElseIf pos2.X < 440 Then
+                                If pos1.X >= 224 And pos1.X < 440 Then flag = True
+                            ElseIf pos2.X < 656 Then
+                                If pos1.X >= 440 And pos1.X < 656 Then flag = True
+                            ElseIf pos1.X >= 656 Then
                                 flag = True
                             End If
                         End If
-                    ElseIf e2.Location.Y < 440 Then
-                        If e1.Location.Y >= 224 And e1.Location.Y < 440 Then
-                            If e2.Location.X < 224 Then
-                                If e1.Location.X < 224 Then flag = True
-                            ElseIf e2.Location.X < 440 Then
-                                If e1.Location.X >= 224 And e1.Location.X < 440 Then flag = True
-                            ElseIf e2.Location.X < 656 Then
-                                If e1.Location.X >= 440 And e1.Location.X < 656 Then flag = True
-                            ElseIf e1.Location.X >= 656 Then
+                    ElseIf pos2.Y < 440 Then
+                        If pos1.Y >= 224 And pos1.Y < 440 Then
+                            If pos2.X < 224 Then
+                                If pos1.X < 224 Then flag = True
+                            ElseIf pos2.X < 440 Then
+                                If pos1.X >= 224 And pos1.X < 440 Then flag = True
+                            ElseIf pos2.X < 656 Then
+                                If pos1.X >= 440 And pos1.X < 656 Then flag = True
+                            ElseIf pos1.X >= 656 Then
                                 flag = True
                             End If
                         End If
-                    ElseIf e2.Location.Y < 656 Then
-                        If e1.Location.Y >= 440 And e1.Location.Y < 656 Then
-                            If e2.Location.X < 224 Then
-                                If e1.Location.X < 224 Then flag = True
-                            ElseIf e2.Location.X < 440 Then
-                                If e1.Location.X >= 224 And e1.Location.X < 440 Then flag = True
-                            ElseIf e2.Location.X < 656 Then
-                                If e1.Location.X >= 440 And e1.Location.X < 656 Then flag = True
-                            ElseIf e1.Location.X >= 656 Then
+                    ElseIf pos2.Y < 656 Then
+                        If pos1.Y >= 440 And pos1.Y < 656 Then
+                            If pos2.X < 224 Then
+                                If pos1.X < 224 Then flag = True
+                            ElseIf pos2.X < 440 Then
+                                If pos1.X >= 224 And pos1.X < 440 Then flag = True
+                            ElseIf pos2.X < 656 Then
+                                If pos1.X >= 440 And pos1.X < 656 Then flag = True
+                            ElseIf pos1.X >= 656 Then
                                 flag = True
                             End If
                         End If
-                    ElseIf e1.Location.Y >= 656 Then
-                        If e2.Location.X < 224 Then
-                            If e1.Location.X < 224 Then flag = True
-                        ElseIf e2.Location.X < 440 Then
-                            If e1.Location.X >= 224 And e1.Location.X < 440 Then flag = True
-                        ElseIf e2.Location.X < 656 Then
-                            If e1.Location.X >= 440 And e1.Location.X < 656 Then flag = True
-                        ElseIf e1.Location.X >= 656 Then
+                    ElseIf pos1.Y >= 656 Then
+                        If pos2.X < 224 Then
+                            If pos1.X < 224 Then flag = True
+                        ElseIf pos2.X < 440 Then
+                            If pos1.X >= 224 And pos1.X < 440 Then flag = True
+                        ElseIf pos2.X < 656 Then
+                            If pos1.X >= 440 And pos1.X < 656 Then flag = True
+                        ElseIf pos1.X >= 656 Then
                             flag = True
                         End If
                     End If
