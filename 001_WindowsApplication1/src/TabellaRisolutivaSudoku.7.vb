@@ -87,11 +87,12 @@ Partial Public Class TabellaRisolutivaSudoku
         Dim e1 As sudokuElement4x4 = CType(sender, sudokuElement4x4)
         ' Scrolling the form moves every cell by AutoScrollPosition, so the places below are the
         ' unscrolled ones that the bands are measured in.
-        Dim pos1 As Point = e1.Location - New Size(AutoScrollPosition)
+        Dim scrolled As New Size(AutoScrollPosition)
+        Dim pos1 As Point = e1.Location - scrolled
         For Each cont As Control In Me.Controls
             If TypeOf cont Is sudokuElement4x4 Then
                 Dim e2 As sudokuElement4x4 = CType(cont, sudokuElement4x4)
-                Dim pos2 As Point = e2.Location - New Size(AutoScrollPosition)
+                Dim pos2 As Point = e2.Location - scrolled
                 Dim flag As Boolean = False
                 ' Cells are compared by name, so the sender never updates itself.
                 If Not e2.Name = e1.Name Then
