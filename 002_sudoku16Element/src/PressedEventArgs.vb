@@ -1,8 +1,7 @@
 Imports System
 
 ''' <summary>
-''' The cases for PressedEventArgs,
-''' to store the data made by KeyPressed event
+''' The digit n of the sudokuElement1x16 button that raised PressedN or ReleasedN.
 ''' </summary>
 Public Class PressedEventArgs
     Inherits EventArgs

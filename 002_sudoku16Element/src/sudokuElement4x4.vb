@@ -43,7 +43,7 @@ Public Class sudokuElement4x4
     Private last15 As Color
     Private last16 As Color
 
-    Private Sub sudokuElement3x3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub sudokuElement4x4_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         arg = New MagicEventArgs()
     End Sub
 
