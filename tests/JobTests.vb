@@ -6,7 +6,7 @@ Imports WindowsApplication1
 Public Class JobTests
 
     <Fact>
-    Public Sub J1_MainOpensTheWindowWithGridBarLinkAndButtons()
+    Public Sub MainOpensTheWindowWithGridBarLinkAndButtons()
         OnStaThread(Sub()
                         Dim seen As TabellaRisolutivaSudoku = Nothing
                         Dim cells As Integer, cols As New HashSet(Of Integer), rows As New HashSet(Of Integer)
@@ -44,7 +44,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J2_LeftClickCyclesWhiteBlackRedWhite_AndGreenGoesWhite()
+    Public Sub LeftClickCyclesWhiteBlackRedWhite_AndGreenGoesWhite()
         WithForm(Sub(f)
                      Dim b As Button = Candidate(Cells(f)(0), 5)
                      Dim seen As New List(Of Color)
@@ -60,7 +60,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J3_RightClickSetsTheDigitAndBlacksItInRowColumnAndBox()
+    Public Sub RightClickSetsTheDigitAndBlacksItInRowColumnAndBox()
         WithForm(Sub(f)
                      Dim cell As sudokuElement4x4 = CellAt(f, 5, 6)
                      RightClick(Candidate(cell, 7))
@@ -82,7 +82,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J4_RightClickOnTheRedDigitClearsCellAndPeers()
+    Public Sub RightClickOnTheRedDigitClearsCellAndPeers()
         WithForm(Sub(f)
                      Dim cell As sudokuElement4x4 = CellAt(f, 12, 3)
                      RightClick(Candidate(cell, 16))
@@ -94,7 +94,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J5_HoldingADigitOnTheBarShowsOnlyThatDigitUntilReleased()
+    Public Sub HoldingADigitOnTheBarShowsOnlyThatDigitUntilReleased()
         WithForm(Sub(f)
                      RightClick(Candidate(CellAt(f, 0, 0), 3))
                      Dim before As List(Of String) = Cells(f).Select(Function(c) c.Status).ToList()
@@ -112,7 +112,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J6_SaveWritesOneNameStatusLinePerCell()
+    Public Sub SaveWritesOneNameStatusLinePerCell()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".sdk")
         WithForm(Sub(f)
                      Dim cell As sudokuElement4x4 = CellAt(f, 2, 2)
@@ -127,7 +127,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J7_LoadSetsNamedCellsAndSkipsBadLines()
+    Public Sub LoadSetsNamedCellsAndSkipsBadLines()
         Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".sdk")
         File.WriteAllLines(path, New String() {
             "SudokuElement4x47:0123012301230123",
@@ -144,7 +144,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub J9_ShowNAndHideNActOnlyWhereTheSnapshotWasWhite()
+    Public Sub ShowNAndHideNActOnlyWhereTheSnapshotWasWhite()
         WithForm(Sub(f)
                      Dim cell As sudokuElement4x4 = Cells(f)(0)
                      cell.Status = "1200000000000000"
