@@ -10,4 +10,11 @@ Partial Public Class TabellaRisolutivaSudoku
 
 #End Region
 
+#Region " Codice generato da Progettazione Windows Form "
+
+    'SudokuElement4x4 
+
+
+#End Region
+
 End Class

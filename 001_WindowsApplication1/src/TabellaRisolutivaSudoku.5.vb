@@ -1,4 +1,0 @@
-Partial Public Class TabellaRisolutivaSudoku
-  Inherits System.Windows.Forms.Form
-
-End Class
