@@ -181,7 +181,7 @@ Partial Public Class TabellaRisolutivaSudoku
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
     ''' <summary>
-    ''' These declarations, from here down to SudokuElement4x451, hold the remaining blocks,
+    ''' These declarations, from here down to SudokuElement4x412, hold the remaining blocks,
     ''' including the low suffixes 1 to 13. They belong to the same set as those above, even though
     ''' they are declared after the buttons and dialogs.
     ''' </summary>
